@@ -90,4 +90,16 @@ Public Class FCALENDARIO_CITA
     Private Sub DGVNoActivo_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVNoActivo.CellContentClick
         FCITACEX.FECHA_CITADO.Value = DGVNoActivo.Item(e.ColumnIndex, e.RowIndex).Value
     End Sub
+
+    Private Sub BMostrarCITACEX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BMostrarCITACEX.Click
+        FormMDI.MainMenuStrip.Items.Item("ShowCITACEXToolStripMenuItem").PerformClick()
+    End Sub
+
+    Private Sub BAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BAgregar.Click
+        Dim DataTableFechasNOOtorgadas As DataTable = DGVNoActivo.DataSource
+
+        If DataTableFechasNOOtorgadas IsNot Nothing Then
+            DataTableFechasNOOtorgadas.Rows.Add(FCITACEX.FECHA_CITADO.Value.ToShortDateString)
+        End If
+    End Sub
 End Class

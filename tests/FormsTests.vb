@@ -91,4 +91,33 @@ Public Class FormsTests
                 Assert.True(ShownInMDI(forms, forms.FCALENDARIO_CITA))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub MostrarCITACEXShowsTheClickedDateInsideTheMainWindow()
+        Run(Sub(forms)
+                ClickMenu(forms, "ShowCALENDARIOToolStripMenuItem")
+                Dim calendar = forms.FCALENDARIO_CITA
+                calendar.BLleanarDGV.PerformClick()
+                ClickCell(calendar.DGVActivo, 1)
+                calendar.BMostrarCITACEX.PerformClick()
+                Assert.True(ShownInMDI(forms, forms.FCITACEX))
+                Assert.Equal(New Date(2020, 4, 17), forms.FCITACEX.FECHA_CITADO.Value.Date)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AgregarAddsTheChosenDateToTheFreeDatesOnceFilled()
+        Run(Sub(forms)
+                ClickMenu(forms, "ShowCALENDARIOToolStripMenuItem")
+                Dim calendar = forms.FCALENDARIO_CITA
+                calendar.BAgregar.PerformClick()
+                Assert.Empty(calendar.LBNoOtorgada.Items)
+                Assert.Null(calendar.DGVNoActivo.DataSource)
+                calendar.BLleanarDGV.PerformClick()
+                ClickCell(calendar.DGVActivo, 1)
+                calendar.BAgregar.PerformClick()
+                Assert.Equal("17/04/2020", ListDates(calendar.LBNoOtorgada).Last())
+                Assert.Equal("17/04/2020", GridDates(calendar.DGVNoActivo).Last())
+            End Sub)
+    End Sub
 End Class
