@@ -19,6 +19,12 @@ Public Class FormsTests
         forms.FormMDI.MainMenuStrip.Items.Item(name).PerformClick()
     End Sub
 
+    Private Shared Function FilledCalendar(ByVal forms As FechaOtorgar.My.MyProject.MyForms) As FechaOtorgar.FCALENDARIO_CITA
+        ClickMenu(forms, "ShowCALENDARIOToolStripMenuItem")
+        forms.FCALENDARIO_CITA.BLleanarDGV.PerformClick()
+        Return forms.FCALENDARIO_CITA
+    End Function
+
     Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer)
         GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
             .Invoke(grid, New Object() {New DataGridViewCellEventArgs(0, row)})
@@ -49,9 +55,7 @@ Public Class FormsTests
     <Fact>
     Public Sub FillListsFreeWeekdaysAndGrantedDatesOfTheSampleRange()
         Run(Sub(forms)
-                ClickMenu(forms, "ShowCALENDARIOToolStripMenuItem")
-                Dim calendar = forms.FCALENDARIO_CITA
-                calendar.BLleanarDGV.PerformClick()
+                Dim calendar = FilledCalendar(forms)
                 Dim free = {"14/04/2020", "15/04/2020", "16/04/2020", "20/04/2020", "21/04/2020", "23/04/2020"}
                 Dim granted = {"13/04/2020", "17/04/2020", "22/04/2020"}
                 Assert.Equal(free, GridDates(calendar.DGVNoActivo))
@@ -73,9 +77,7 @@ Public Class FormsTests
     <Fact>
     Public Sub ClickOnAGridDatePutsItIntoFechaCitado()
         Run(Sub(forms)
-                ClickMenu(forms, "ShowCALENDARIOToolStripMenuItem")
-                Dim calendar = forms.FCALENDARIO_CITA
-                calendar.BLleanarDGV.PerformClick()
+                Dim calendar = FilledCalendar(forms)
                 ClickCell(calendar.DGVNoActivo, 2)
                 Assert.Equal(New Date(2020, 4, 16), forms.FCITACEX.FECHA_CITADO.Value.Date)
                 ClickCell(calendar.DGVActivo, 1)
@@ -95,9 +97,7 @@ Public Class FormsTests
     <Fact>
     Public Sub MostrarCITACEXShowsTheClickedDateInsideTheMainWindow()
         Run(Sub(forms)
-                ClickMenu(forms, "ShowCALENDARIOToolStripMenuItem")
-                Dim calendar = forms.FCALENDARIO_CITA
-                calendar.BLleanarDGV.PerformClick()
+                Dim calendar = FilledCalendar(forms)
                 ClickCell(calendar.DGVActivo, 1)
                 calendar.BMostrarCITACEX.PerformClick()
                 Assert.True(ShownInMDI(forms, forms.FCITACEX))
