@@ -18,8 +18,12 @@ Public Class FCALENDARIO_CITA
         Dim DiaIniciale As Date
         Dim DiaFinale As Date
 
-        ' The implicit conversion follows the current culture, and text that is not a date throws
-        ' here.
+        ' The implicit conversion follows the current culture; IsDate checks the text the same way
+        ' first, so text that is not a date is reported instead of throwing.
+        If Not IsDate(TBFechaIniciale.Text) Or Not IsDate(TBFechaFinale.Text) Then
+            MsgBox("Fecha iniciale y fecha finale deben ser fechas válidas.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         DiaIniciale = TBFechaIniciale.Text
         DiaFinale = TBFechaFinale.Text
 

@@ -66,11 +66,24 @@ Public Class FormsTests
     End Sub
 
     <Fact>
-    Public Sub FillThrowsOnTextThatIsNotADate()
+    Public Sub FillReportsTextThatIsNotADateAndListsNothing()
         Run(Sub(forms)
                 ClickMenu(forms, "ShowCALENDARIOToolStripMenuItem")
-                forms.FCALENDARIO_CITA.TBFechaFinale.Text = "no es fecha"
-                Assert.Throws(Of InvalidCastException)(Sub() forms.FCALENDARIO_CITA.BLleanarDGV.PerformClick())
+                Dim calendar = forms.FCALENDARIO_CITA
+                calendar.TBFechaFinale.Text = "no es fecha"
+                Dim reported = False
+                Using closer As New Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
+                    ' The message box is modal; the timer ticks inside its loop and closes it.
+                    AddHandler closer.Tick, Sub()
+                                                For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                    If open.Modal Then reported = True : open.Close()
+                                                Next
+                                            End Sub
+                    calendar.BLleanarDGV.PerformClick()
+                End Using
+                Assert.True(reported)
+                Assert.Null(calendar.DGVNoActivo.DataSource)
+                Assert.Null(calendar.DGVActivo.DataSource)
             End Sub)
     End Sub
 
