@@ -48,8 +48,7 @@ Public Class FCALENDARIO_CITA
         DataTableFechasNOOtorgadas.TableName = "FechasNoOtorgadas"
         DataTableFechasNOOtorgadas.Columns.Add("Fechas")
 
-        ' Do...Loop While runs the body once even when the start date is after the end date.
-        Do
+        Do While FechaNoActivo <= DiaFinale
 
             flagEsNoActivo = True
 
@@ -76,7 +75,7 @@ Public Class FCALENDARIO_CITA
 
             FechaNoActivo = FechaNoActivo.AddDays(1)
 
-        Loop While FechaNoActivo <= DiaFinale
+        Loop
 
         DataSetMisFechas.Tables.Add(DataTableFechasNOOtorgadas)
 
